@@ -1,0 +1,63 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents gb_comport As System.Windows.Forms.GroupBox
+    Friend WithEvents btnComport As System.Windows.Forms.Button
+    Friend WithEvents gbTimeSet As System.Windows.Forms.GroupBox
+    Friend WithEvents btnTimeSet As System.Windows.Forms.Button
+    Friend WithEvents lbSecond As System.Windows.Forms.Label
+    Friend WithEvents lbMinute As System.Windows.Forms.Label
+    Friend WithEvents nudSecond As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMinute As System.Windows.Forms.NumericUpDown
+    Friend WithEvents btnAllRun As System.Windows.Forms.Button
+    Friend WithEvents btn_exit As System.Windows.Forms.Button
+    Friend WithEvents btnAllReset As System.Windows.Forms.Button
+    Friend WithEvents gb_ch1 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_updown_ch1 As System.Windows.Forms.Button
+    Friend WithEvents Serial_1Port As System.IO.Ports.SerialPort
+    Friend WithEvents btn_reg_ch1 As System.Windows.Forms.Button
+    Friend WithEvents btn_reset_ch1 As System.Windows.Forms.Button
+    Friend WithEvents txb_timer_ch1 As System.Windows.Forms.TextBox
+    Friend WithEvents gbPort2 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbbPort2 As System.Windows.Forms.ComboBox
+    Friend WithEvents gbPort1 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbbPort1 As System.Windows.Forms.ComboBox
+    Friend WithEvents gb_ch2 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_reset_ch2 As System.Windows.Forms.Button
+    Friend WithEvents btn_reg_ch2 As System.Windows.Forms.Button
+    Friend WithEvents btn_updown_ch2 As System.Windows.Forms.Button
+    Friend WithEvents txb_timer_ch2 As System.Windows.Forms.TextBox
+    Friend WithEvents gb_ch3 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_reset_ch3 As System.Windows.Forms.Button
+    Friend WithEvents btn_reg_ch3 As System.Windows.Forms.Button
+    Friend WithEvents btn_updown_ch3 As System.Windows.Forms.Button
+    Friend WithEvents txb_timer_ch3 As System.Windows.Forms.TextBox
+    Friend WithEvents gb_ch4 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_reset_ch4 As System.Windows.Forms.Button
+    Friend WithEvents btn_reg_ch4 As System.Windows.Forms.Button
+    Friend WithEvents btn_updown_ch4 As System.Windows.Forms.Button
+    Friend WithEvents txb_timer_ch4 As System.Windows.Forms.TextBox
+    Friend WithEvents gb_ch5 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_reset_ch5 As System.Windows.Forms.Button
+    Friend WithEvents btn_reg_ch5 As System.Windows.Forms.Button
+    Friend WithEvents btn_updown_ch5 As System.Windows.Forms.Button
+    Friend WithEvents txb_timer_ch5 As System.Windows.Forms.TextBox
+    Friend WithEvents gb_ch10 As GroupBox
+    Friend WithEvents btn_reset_ch10 As Button
+    Friend WithEvents btn_reg_ch10 As Button
+    Friend WithEvents btn_updown_ch10 As Button
+    Friend WithEvents txb_timer_ch10 As TextBox
+    Friend WithEvents gb_ch9 As GroupBox
+    Friend WithEvents btn_reset_ch9 As Button
+    Friend WithEvents btn_reg_ch9 As Button
+    Friend WithEvents btn_updown_ch9 As Button
+    Friend WithEvents txb_timer_ch9 As TextBox
+    Friend WithEvents gb_ch8 As GroupBox
+    Friend WithEvents btn_reset_ch8 As Button
+    Friend WithEvents btn_reg_ch8 As Button
+    Friend WithEvents btn_updown_ch8 As Button
+    Friend WithEvents txb_timer_ch8 As TextBox
+    Friend WithEvents gb_ch7 As GroupBox
+    Friend WithEvents btn_reset_ch7 As Button
+
+End Class
