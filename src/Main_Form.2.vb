@@ -34,8 +34,8 @@ Partial Public Class Main_Form
     ''' Four serial command names in fixed order: status, stop mask, start mask, stop all.
     ''' </summary>
     Dim commandSelect(3) As String
-    Dim mqttBroker As String = String.Empty
-    Dim mqttTopic As String = String.Empty
+    Public mqttBroker As String = String.Empty
+    Public mqttTopic As String = String.Empty
     Dim mqttSendData As String = String.Empty
     Dim filePath As String = AppDomain.CurrentDomain.BaseDirectory + "\TestCount"
 
