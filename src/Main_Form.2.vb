@@ -250,8 +250,8 @@ Partial Public Class Main_Form
 
                                     End If
                                 End If
-                            ' Marks all ten channels of this port as stopped early, whatever their
-                            ' current state.
+                            ' Marks the busy channels among the ten of this port as stopped early;
+                            ' idle ones stay idle, as with the all-stop button.
                             Case commandSelect(3)
                                 For chIndex As Integer = 1 To 10
 
@@ -261,7 +261,7 @@ Partial Public Class Main_Form
                                     Else
                                         chNum = chIndex
                                     End If
-                                    runState(chNum) = 3
+                                    If runState(chNum) <> 0 Then runState(chNum) = 3
 
                                 Next
 
