@@ -9,6 +9,7 @@ Friend NotInheritable Class Broker
 
     Public Shared Sub Start()
         If running IsNot Nothing Then Return
+        If Listening() Then Throw New InvalidOperationException("A broker listens on localhost:1883 already: stop it first")
         running = Process.Start(New ProcessStartInfo("mosquitto", "-p 1883") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
         Ui.Until(Function() Listening())
     End Sub

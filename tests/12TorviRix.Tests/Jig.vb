@@ -29,6 +29,9 @@ Friend Module Jig
     ''' <summary>Shows the main window afresh; returns the message boxes that start-up raised.</summary>
     Public Function Start() As List(Of String)
         [Stop]()
+        ' A person takes a moment to start the program again; meanwhile the device sends a status
+        ' frame, which the first poll reads.
+        Thread.Sleep(400)
         Return Ui.Run(Sub() Ui.Forms.Main_Form.Show())
     End Function
 

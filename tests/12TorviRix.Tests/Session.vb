@@ -8,6 +8,7 @@ Public Class Session
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Jig.Stop()
+        Device.Stop()
         Broker.Stop()
     End Sub
 End Class

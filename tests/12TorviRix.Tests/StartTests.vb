@@ -24,4 +24,14 @@ Public Class StartTests
                    Assert.Equal("01:30", Main.txbSglCH10.Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ViewSwitchShowsThePortOrTheTimeGroup()
+        Clean()
+        Start()
+        Ui.Run(Sub() Main.rdbTime.Checked = True)
+        Assert.True(Ui.Get(Function() Main.gbTimeSet.Visible AndAlso Not Main.gb_comport.Visible))
+        Ui.Run(Sub() Main.rdbPort.Checked = True)
+        Assert.True(Ui.Get(Function() Main.gb_comport.Visible AndAlso Not Main.gbTimeSet.Visible))
+    End Sub
 End Class
