@@ -728,9 +728,9 @@ err:
     Private Sub saveLocalFile(chNum As Short)
         Try
             Dim writeText As String = String.Empty
-            Dim playYear As String = Format(playDate(chNum), "yyyy")
-            Dim playMonth As String = Format(playDate(chNum), "MM")
-            Dim playDatestr As String = Format(playDate(chNum), "dd")
+            Dim playYear As String = Format(CDate(playDate(chNum)), "yyyy")
+            Dim playMonth As String = Format(CDate(playDate(chNum)), "MM")
+            Dim playDatestr As String = Format(CDate(playDate(chNum)), "dd")
 
             If Dir(filePath, FileAttribute.Directory) = "" Then
                 MkDir(filePath)

@@ -200,4 +200,23 @@ Public Class SerialTests
         Assert.Equal("15:00", Text(Function() Main.txb_timer_ch2))
         Assert.Equal(Color.FromArgb(255, 192, 128), Ui.Get(Function() Main.txb_timer_ch2.BackColor))
     End Sub
+
+    <Fact>
+    Public Sub TheDayCountIsReadBackFromTheMonthlyRecordAtStart()
+        StartConnected(0, 1)
+        Ui.Run(Sub()
+                   Main.btn_updown_ch1.PerformClick()
+                   Main.btn_updown_ch2.PerformClick()
+               End Sub)
+        Ui.Until(Function() Text(Function() Main.txbToday) = "2")
+        Dim record As String = Path.Combine(Folder, "TestCount", Now.ToString("yyyy_MM") & ".csv")
+        Dim today As String = Now.ToString("yyyy-MM-dd")
+        Assert.Equal("TestDate,RunCount" & vbCrLf & today & ",2" & vbCrLf, File.ReadAllText(record))
+
+        Start()
+        Assert.Equal("2", Text(Function() Main.txbToday))
+        Ui.Run(Sub() Main.btn_updown_ch1.PerformClick())
+        Ui.Until(Function() Text(Function() Main.txbToday) = "3")
+        Assert.Equal("TestDate,RunCount" & vbCrLf & today & ",3" & vbCrLf, File.ReadAllText(record))
+    End Sub
 End Class
