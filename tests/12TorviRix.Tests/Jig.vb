@@ -9,15 +9,16 @@ Friend Module Jig
         Return Path.Combine(Folder, "Config", name)
     End Function
 
-    ''' <summary>Removes what earlier runs left: settings and records.</summary>
-    Public Sub Clean(Optional configIni As String = Nothing)
+    ''' <summary>
+    ''' Removes what earlier runs left (settings and records), then writes the given settings.
+    ''' </summary>
+    Public Sub Clean(Optional configIni As String = Nothing, Optional mqttIni As String = Nothing)
         For Each name As String In {"Config", "TestCount"}
             If Directory.Exists(Path.Combine(Folder, name)) Then Directory.Delete(Path.Combine(Folder, name), True)
         Next
-        If configIni IsNot Nothing Then
-            Directory.CreateDirectory(Path.Combine(Folder, "Config"))
-            File.WriteAllText(ConfigFile("Config.ini"), configIni)
-        End If
+        Directory.CreateDirectory(Path.Combine(Folder, "Config"))
+        If configIni IsNot Nothing Then File.WriteAllText(ConfigFile("Config.ini"), configIni)
+        If mqttIni IsNot Nothing Then File.WriteAllText(ConfigFile("TD_Select_MQTT_Config.ini"), mqttIni)
     End Sub
 
     Public ReadOnly Property Main As _12.TorviRix.Main_Form

@@ -40,9 +40,7 @@ Public Class ManagerTests
 
     <Fact>
     Public Sub LogoDoubleClickShowsBrokerTopicAndConnection()
-        Clean()
-        Directory.CreateDirectory(Path.Combine(Folder, "Config"))
-        File.WriteAllText(ConfigFile("TD_Select_MQTT_Config.ini"), "localhost^jig/press")
+        Clean(mqttIni:="localhost^jig/press")
         Broker.Start()
         Start()
         Dim shown As List(Of String) = Ui.Run(Sub()

@@ -4,9 +4,9 @@ Imports System.Text.RegularExpressions
 Public Class SerialTests
 
     ''' <summary>Starts the program with both stand-in ports reopened from Config.ini.</summary>
-    Private Shared Function StartConnected(minutes As Integer, seconds As Integer) As List(Of String)
+    Private Shared Function StartConnected(minutes As Integer, seconds As Integer, Optional mqttIni As String = Nothing) As List(Of String)
         Device.Start()
-        Clean(minutes & "^" & seconds & "^True^/dev/ttyUSB0^/dev/ttyUSB1")
+        Clean(minutes & "^" & seconds & "^True^/dev/ttyUSB0^/dev/ttyUSB1", mqttIni)
         Return Start()
     End Function
 
@@ -88,9 +88,7 @@ Public Class SerialTests
     <Fact>
     Public Sub CountdownToZeroPassesAndIsRecordedPublishedAndCounted()
         Broker.Start()
-        StartConnected(0, 3)
-        File.WriteAllText(ConfigFile("TD_Select_MQTT_Config.ini"), "localhost^jig/press")
-        Start()
+        StartConnected(0, 3, "localhost^jig/press")
         Dim subscriber As Process = Process.Start(New ProcessStartInfo("mosquitto_sub", "-h localhost -t jig/press -C 1 -W 20") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Ui.Idle(500)
 
