@@ -594,7 +594,9 @@ Partial Public Class Main_Form
             If state_updown(chNumPort, 1, usePort) = True Then
                 processRun(chNum)
             Else
-                runState(chNum) = 0
+                ' A failed stop leaves the channel running, as the device still is, so it can be
+                ' stopped again.
+                runState(chNum) = 2
                 MsgBox("데이터 통신 불량", vbCritical)
             End If
         Else

@@ -83,6 +83,14 @@ Public Class SerialTests
         Assert.Equal(Color.Red, Ui.Get(Function() Main.txb_timer_ch1.BackColor))
         Assert.Equal("시  작", Text(Function() Main.btn_updown_ch1))
         Assert.Equal("정  지", Text(Function() Main.btn_updown_ch13))
+
+        ' A stop that cannot be sent leaves the channel running, so it can be stopped again.
+        Ui.Run(Sub() Main.Serial_2Port.Close())
+        Assert.Contains("데이터 통신 불량", Ui.Run(Sub() Main.btn_updown_ch13.PerformClick()))
+        Ui.Run(Sub() Main.Serial_2Port.Open())
+        Ui.Run(Sub() Main.btn_updown_ch13.PerformClick())
+        Device.Expect(1, "[setsolch 3,1]")
+        Assert.Equal("시  작", Text(Function() Main.btn_updown_ch13))
     End Sub
 
     <Fact>
