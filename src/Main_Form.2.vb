@@ -269,9 +269,9 @@ Partial Public Class Main_Form
                     Next
 
                     ' Anything that arrived after ReadExisting is discarded here, so each poll
-                    ' only sees one read.
+                    ' only sees one read. Commands still going out are let out, not discarded.
                     chSerial(serialNum).DiscardInBuffer()
-                    chSerial(serialNum).DiscardOutBuffer()
+                    chSerial(serialNum).BaseStream.Flush()
 
                     rxMessage = String.Empty
                     cmdMessage = String.Empty
@@ -281,7 +281,7 @@ Partial Public Class Main_Form
                     ' while data keeps arriving between 500 ms polls.
                     txbState.BackColor = Color.Red
                     chSerial(serialNum).DiscardInBuffer()
-                    chSerial(serialNum).DiscardOutBuffer()
+                    chSerial(serialNum).BaseStream.Flush()
                 End If
 
             Else
@@ -852,8 +852,9 @@ Partial Public Class Main_Form
         Try
             If srl_name.IsOpen Then
                 ' Clearing the input here also drops replies not yet read by the polling thread.
+                ' Earlier commands still going out are let out first, not discarded.
                 srl_name.DiscardInBuffer()
-                srl_name.DiscardOutBuffer()
+                srl_name.BaseStream.Flush()
 
                 If (srl_name.BytesToRead <> 0) Then
                     srl_name.DiscardInBuffer()
