@@ -198,8 +198,9 @@ Partial Public Class Main_Form
                             Case commandSelect(0)
                                 txbState.BackColor = Color.Green
 
-                            ' carVal(0) is a channel bit mask. Channels that are starting or
-                            ' running are marked 4 when their countdown is at zero and 3
+                            ' carVal(0) is a channel bit mask. A channel whose start is still
+                            ' waiting for playTimer goes back to idle, since it never ran. Running
+                            ' channels are marked 4 when their countdown is at zero and 3
                             ' otherwise. The actual stop happens on the next playTimer tick
                             ' through btnRunning.
                             Case commandSelect(1)
@@ -216,7 +217,9 @@ Partial Public Class Main_Form
                                             If thName = "TH2" Then
                                                 chNum = chNum + 10
                                             End If
-                                            If runState(chNum) = 1 Or runState(chNum) = 2 Then
+                                            If runState(chNum) = 1 Then
+                                                runState(chNum) = 0
+                                            ElseIf runState(chNum) = 2 Then
                                                 If nowTime(chNum) = 0 Then
                                                     runState(chNum) = 4
                                                 Else
@@ -251,7 +254,8 @@ Partial Public Class Main_Form
                                     End If
                                 End If
                             ' Marks the busy channels among the ten of this port as stopped early;
-                            ' idle ones stay idle, as with the all-stop button.
+                            ' idle ones stay idle and a start still waiting for playTimer is
+                            ' dropped, as with the all-stop button.
                             Case commandSelect(3)
                                 For chIndex As Integer = 1 To 10
 
@@ -261,6 +265,7 @@ Partial Public Class Main_Form
                                     Else
                                         chNum = chIndex
                                     End If
+                                    If runState(chNum) = 1 Then runState(chNum) = 0
                                     If runState(chNum) <> 0 Then runState(chNum) = 3
 
                                 Next

@@ -704,8 +704,9 @@ err:
             If Not playTimer.Enabled Then playTimer.Enabled = True
             Dim count As Integer = portCount
             For i As Integer = 1 To count
-                ' Only idle channels (state 0) are started. On the other branch, every non-idle
-                ' channel is set to 3 and idle ones are left alone.
+                ' Only idle channels (state 0) are started. On the other branch, a start still
+                ' waiting for playTimer (1) is dropped, every other non-idle channel is set to 3
+                ' and idle ones are left alone.
                 If runState(i) = 0 Then
                     runState(i) = 1
                 End If
@@ -714,6 +715,7 @@ err:
         Else
             Dim count As Integer = portCount
             For i As Integer = 1 To count
+                If runState(i) = 1 Then runState(i) = 0
                 If runState(i) <> 0 Then
                     runState(i) = 3
                 End If
