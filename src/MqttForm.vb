@@ -55,9 +55,10 @@ emptyFalse:
             dirUse(resultPath)
             Dim resultFilePath As String = resultPath + "\TD_Select_MQTT_Config.ini"
 
-            ' Neither value may contain "^", or loadMqtt finds more than two parts and the OK
-            ' fails.
+            ' Neither value may contain "^": such input gets the bad-data message and the saved
+            ' file is left as it was.
             Dim wContent As String = txbMqttAd.Text + "^" + txbMqttTp.Text
+            If UBound(Split(wContent, "^")) > 1 Then : MsgBox("잘못된 데이터가 존재합니다.", MsgBoxStyle.Critical) : Return False : End If
 
             ' 이미 있으면 지웁니다.
             If File.Exists(resultFilePath) Then : File.Delete(resultFilePath) : End If
