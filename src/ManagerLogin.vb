@@ -1,6 +1,6 @@
 Public Class ManagerLogin
-    Dim managerID As String = "admin"
-    Dim managerPW As String = "1233"
+    Dim managerID As String = My.Settings.ManagerID
+    Dim managerPW As String = My.Settings.ManagerPW
 
     Private Sub ManagerLogin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "WELNODEX Cartridge Film Pressing JIG Program_Ver 1.1.0-ManagerLogin"

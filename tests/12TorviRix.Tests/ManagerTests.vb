@@ -23,6 +23,20 @@ Public Class ManagerTests
         Assert.True(Ui.Get(Function() Ui.Forms.ManagerForm.Visible))
         ' No broker is set, so the status panel is red.
         Assert.Equal(Color.Red, Manager.PanelColor())
+
+        ' The account is the one in the program's settings when the dialog is made.
+        _12.TorviRix.My.Settings("ManagerPW") = "4321"
+        Try
+            Ui.Run(Sub() Ui.Forms.ManagerLogin = Nothing)
+            pending = Ui.Begin(Sub() Main.btnManager.PerformClick())
+            Ui.Until(Function() Ui.Get(Function() Ui.Forms.ManagerLogin.Visible))
+            Assert.Equal({"아이디 혹은 비밀번호가 옳지 않습니다."}, Ui.Run(Sub() login("admin", "1233")))
+            Assert.Empty(Ui.Run(Sub() login("admin", "4321")))
+            Ui.Wait(pending)
+        Finally
+            _12.TorviRix.My.Settings.Reload()
+            Ui.Run(Sub() Ui.Forms.ManagerLogin = Nothing)
+        End Try
     End Sub
 
     <Fact>
