@@ -393,7 +393,7 @@ Partial Public Class Main_Form
         ' Starts every channel stopped. Slot 0 is skipped because no channel uses it.
         For i As Integer = 1 To portCount
             '채널 정지 상태로 설정
-            runState(i) = 0
+            runState(i) = chState.wait
         Next
 
     End Sub

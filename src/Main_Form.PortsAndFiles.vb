@@ -704,20 +704,20 @@ err:
             If Not playTimer.Enabled Then playTimer.Enabled = True
             Dim count As Integer = portCount
             For i As Integer = 1 To count
-                ' Only idle channels (state 0) are started. On the other branch, a start still
-                ' waiting for playTimer (1) is dropped, every other non-idle channel is set to 3
-                ' and idle ones are left alone.
-                If runState(i) = 0 Then
-                    runState(i) = 1
+                ' Only idle channels (wait) are started. On the other branch, a start still
+                ' waiting for playTimer (start) is dropped, every other non-idle channel is set to
+                ' middleStop and idle ones are left alone.
+                If runState(i) = chState.wait Then
+                    runState(i) = chState.start
                 End If
             Next
             btnAllRun.Text = "전체" & vbCrLf & "올리기"
         Else
             Dim count As Integer = portCount
             For i As Integer = 1 To count
-                If runState(i) = 1 Then runState(i) = 0
-                If runState(i) <> 0 Then
-                    runState(i) = 3
+                If runState(i) = chState.start Then runState(i) = chState.wait
+                If runState(i) <> chState.wait Then
+                    runState(i) = chState.middleStop
                 End If
             Next
             btnAllRun.Text = "전체" & vbCrLf & "내리기"

@@ -6,9 +6,9 @@ Partial Public Class Main_Form
 
     Dim chSerial(1) As SerialPort
     ''' <summary>
-    ''' Per-channel state, indexed 1..portCount, index 0 unused. 0 is idle. 1 is start requested. 2
-    ''' is counting down. 3 is stopped early. 4 is countdown reached zero. -1 exists only briefly
-    ''' inside processRun.
+    ''' Per-channel chState, indexed 1..portCount, index 0 unused. wait is idle. start is start
+    ''' requested. play is counting down. middleStop is stopped early. endStop is countdown reached
+    ''' zero. -1 exists only briefly inside processRun.
     ''' </summary>
     Dim runState(portCount) As Short
     Dim openStart As Boolean = False
@@ -200,9 +200,9 @@ Partial Public Class Main_Form
 
                             ' carVal(0) is a channel bit mask. A channel whose start is still
                             ' waiting for playTimer goes back to idle, since it never ran. Running
-                            ' channels are marked 4 when their countdown is at zero and 3
-                            ' otherwise. The actual stop happens on the next playTimer tick
-                            ' through btnRunning.
+                            ' channels are marked endStop when their countdown is at zero and
+                            ' middleStop otherwise. The actual stop happens on the next playTimer
+                            ' tick through btnRunning.
                             Case commandSelect(1)
                                 If CDbl(carVal(0)) > 0 Then
                                     Dim tmpBinary() As Short = chRunParsing(CShort(carVal(0)))
@@ -217,13 +217,13 @@ Partial Public Class Main_Form
                                             If thName = "TH2" Then
                                                 chNum = chNum + 10
                                             End If
-                                            If runState(chNum) = 1 Then
-                                                runState(chNum) = 0
-                                            ElseIf runState(chNum) = 2 Then
+                                            If runState(chNum) = chState.start Then
+                                                runState(chNum) = chState.wait
+                                            ElseIf runState(chNum) = chState.play Then
                                                 If nowTime(chNum) = 0 Then
-                                                    runState(chNum) = 4
+                                                    runState(chNum) = chState.endStop
                                                 Else
-                                                    runState(chNum) = 3
+                                                    runState(chNum) = chState.middleStop
                                                 End If
                                             End If
                                         Next
@@ -231,8 +231,8 @@ Partial Public Class Main_Form
                                     End If
 
                                 End If
-                            ' A remote start only moves idle channels to 1. playTimer then calls
-                            ' btnRunning, which sends the command and starts the countdown.
+                            ' A remote start only moves idle channels to start. playTimer then
+                            ' calls btnRunning, which sends the command and starts the countdown.
                             Case commandSelect(2)
                                 If CDbl(carVal(0)) > 0 Then
 
@@ -246,8 +246,8 @@ Partial Public Class Main_Form
                                             If thName = "TH2" Then
                                                 chNum = chNum + 10
                                             End If
-                                            If runState(chNum) = 0 Then
-                                                runState(chNum) = 1
+                                            If runState(chNum) = chState.wait Then
+                                                runState(chNum) = chState.start
                                             End If
                                         Next
 
@@ -265,8 +265,8 @@ Partial Public Class Main_Form
                                     Else
                                         chNum = chIndex
                                     End If
-                                    If runState(chNum) = 1 Then runState(chNum) = 0
-                                    If runState(chNum) <> 0 Then runState(chNum) = 3
+                                    If runState(chNum) = chState.start Then runState(chNum) = chState.wait
+                                    If runState(chNum) <> chState.wait Then runState(chNum) = chState.middleStop
 
                                 Next
 
@@ -583,25 +583,25 @@ Partial Public Class Main_Form
             chNumPort = chNum
             usePort = chSerial(0)
         End If
-        ' States 0 and 1 send state 0 and start the run. States 2, 3 and 4 send state 1 and finish
-        ' it.
-        If runState(chNum) = 0 Or runState(chNum) = 1 Then
+        ' wait and start send state 0 and start the run. play, middleStop and endStop send state 1
+        ' and finish it.
+        If runState(chNum) = chState.wait Or runState(chNum) = chState.start Then
             If state_updown(chNumPort, 0, usePort) = True Then
                 processRun(chNum)
             Else
                 ' A failed send resets the channel to idle without calling processRun. A run
                 ' stopped this way is neither saved nor published.
-                runState(chNum) = 0
+                runState(chNum) = chState.wait
                 MsgBox("데이터 통신 불량", vbCritical)
             End If
 
-        ElseIf runState(chNum) = 2 Or runState(chNum) = 3 Or runState(chNum) = 4 Then
+        ElseIf runState(chNum) = chState.play Or runState(chNum) = chState.middleStop Or runState(chNum) = chState.endStop Then
             If state_updown(chNumPort, 1, usePort) = True Then
                 processRun(chNum)
             Else
                 ' A failed stop leaves the channel running, as the device still is, so it can be
                 ' stopped again.
-                runState(chNum) = 2
+                runState(chNum) = chState.play
                 MsgBox("데이터 통신 불량", vbCritical)
             End If
         Else
@@ -753,10 +753,10 @@ Partial Public Class Main_Form
 
     Private Sub processRun(chNum As Short)
 
-        If runState(chNum) = 0 Or runState(chNum) = 1 Then
+        If runState(chNum) = chState.wait Or runState(chNum) = chState.start Then
 
-            If runState(chNum) = 0 Then
-                runState(chNum) = 1
+            If runState(chNum) = chState.wait Then
+                runState(chNum) = chState.start
             End If
             runDataReset(chNum)
 
@@ -780,24 +780,24 @@ Partial Public Class Main_Form
             nowTime(chNum) = startTime(chNum)
 
             ' -1 is what runSystemOnOff(True) looks for to lock the time settings and the
-            ' all-reset button. The state must be set to 2 afterwards so the timer starts
+            ' all-reset button. The state must be set to play afterwards so the timer starts
             ' counting.
             runState(chNum) = -1
 
             runSystemOnOff(True)
 
-            runState(chNum) = 2
+            runState(chNum) = chState.play
         Else
 
             Dim testResult As Boolean = False
 
             ' Only a countdown that reached zero counts as a pass.
             If nowTime(chNum) = 0 Then
-                runState(chNum) = 4
+                runState(chNum) = chState.endStop
                 testResult = True
                 chTimeText(chNum).BackColor = Color.Green
             Else
-                runState(chNum) = 3
+                runState(chNum) = chState.middleStop
                 testResult = False
                 chTimeText(chNum).BackColor = Color.Red
             End If
@@ -806,9 +806,9 @@ Partial Public Class Main_Form
             chResetbtn(chNum).Enabled = True
             chStartbtn(chNum).Text = "시  작"
 
-            ' Cleared to 0 before runSystemOnOff(False), which re-enables the controls unless some
-            ' channel is at -1.
-            runState(chNum) = 0
+            ' Cleared to wait before runSystemOnOff(False), which re-enables the controls unless
+            ' some channel is at -1.
+            runState(chNum) = chState.wait
 
             runSystemOnOff(False)
 
@@ -827,7 +827,7 @@ Partial Public Class Main_Form
 
             ' VB converts the text to a number before adding 1.
             txbToday.Text += 1
-            runState(chNum) = 0
+            runState(chNum) = chState.wait
 
         End If
 
@@ -918,7 +918,7 @@ Partial Public Class Main_Form
     Private Sub playTimer_Tick(sender As Object, e As EventArgs) Handles playTimer.Tick
         For i As Integer = 1 To portCount
 
-            If runState(i) = 2 Then
+            If runState(i) = chState.play Then
 
                 nowTime(i) -= 1
 
@@ -939,7 +939,7 @@ Partial Public Class Main_Form
 
                 End If
 
-            ElseIf runState(i) = 3 Or runState(i) = 4 Or runState(i) = 1 Then
+            ElseIf runState(i) = chState.middleStop Or runState(i) = chState.endStop Or runState(i) = chState.start Then
                 btnRunning(i)
             End If
 
