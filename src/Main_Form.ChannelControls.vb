@@ -379,16 +379,16 @@ Partial Public Class Main_Form
         End If
 
         '실린더 명령 제어 문자열
-        commandSelect(0) = "solState"
+        commandSelect(commandList.nowState) = "solState"
         ' Unlike the channel arrays, these two arrays start at index 0 and are not resized here,
         ' so they keep whatever size they had before.
-        commandSelect(1) = "getupsol"
-        commandSelect(2) = "getdnsol"
-        commandSelect(3) = "getemo"
+        commandSelect(commandList.upState) = "getupsol"
+        commandSelect(commandList.downState) = "getdnsol"
+        commandSelect(commandList.emoState) = "getemo"
 
         ' Slot 0 and slot 1 hold the two serial port selectors.
-        chSerialCbb(0) = cbbPort1
-        chSerialCbb(1) = cbbPort2
+        chSerialCbb(serialList.serial1) = cbbPort1
+        chSerialCbb(serialList.serial2) = cbbPort2
 
         ' Starts every channel stopped. Slot 0 is skipped because no channel uses it.
         For i As Integer = 1 To portCount

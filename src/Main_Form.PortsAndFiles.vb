@@ -319,7 +319,7 @@ Partial Public Class Main_Form
                 End If
 
                 ' The two port boxes must name different ports.
-                If chSerialCbb(0).SelectedItem = chSerialCbb(1).SelectedItem Then
+                If chSerialCbb(serialList.serial1).SelectedItem = chSerialCbb(serialList.serial2).SelectedItem Then
                     MsgBox("같은 COM포트를 사용할 수 없습니다. 다시 설정하여 주십시오.", vbExclamation)
                     Exit Sub
                 End If
@@ -349,11 +349,11 @@ Partial Public Class Main_Form
         ' A checked rdbport10 means one serial port; otherwise two are used.
         If rdbport10.Checked Then
             ReDim chSerial(0)
-            chSerial(0) = Serial_1Port
+            chSerial(serialList.serial1) = Serial_1Port
         Else
             ReDim chSerial(1)
-            chSerial(0) = Serial_1Port
-            chSerial(1) = Serial_2Port
+            chSerial(serialList.serial1) = Serial_1Port
+            chSerial(serialList.serial2) = Serial_2Port
         End If
     End Sub
 
@@ -385,7 +385,7 @@ Partial Public Class Main_Form
                     ' Each open port gets its own reader thread: index 0 uses runCH1_Thread and
                     ' index 1 uses runCH2_Thread. exitProcess aborts these before closing the
                     ' ports.
-                    If serialNum = 0 Then
+                    If serialNum = serialList.serial1 Then
                         ch1_ThreadRun()
                     Else
                         ch2_ThreadRun()
@@ -470,7 +470,7 @@ err:
                 ' The file must hold exactly five ^-separated fields: minute, second, two-port
                 ' flag, port 1 and port 2. Any other count falls back to the defaults below. An
                 ' empty port 2 still counts as a field, so "15^0^False^COM3^" is valid.
-                If col = 4 Then
+                If col = saveList.com2 Then
                     For i As Integer = 0 To col
                         Dim dataText As String
                         If i = col Then
@@ -480,7 +480,7 @@ err:
                             configText = Mid(configText, InStr(configText, "^", CompareMethod.Binary) + 1, configText.Length)
                         End If
                         Select Case i
-                            Case 0
+                            Case saveList.min
                                 If IsNumeric(dataText) Then
                                     minSet = CType(dataText, Integer)
                                 Else
@@ -488,7 +488,7 @@ err:
                                 End If
 
                                 nudMinute.Value = minSet
-                            Case 1
+                            Case saveList.sec
                                 If IsNumeric(dataText) Then
                                     secSet = CType(dataText, Integer)
                                 Else
@@ -498,7 +498,7 @@ err:
                                 nudSecond.Value = secSet
                             ' This field is read before the port fields because OpenSerial picks
                             ' the baud rate from rdbport10.
-                            Case 2
+                            Case saveList.chCount
                                 ' Text other than True or False makes CType throw, which jumps to
                                 ' err and restores the defaults.
                                 If CType(dataText, Boolean) Then
@@ -508,29 +508,29 @@ err:
                                     rdbport10.Checked = True
                                     rdbport20.Checked = False
                                 End If
-                            Case 3
+                            Case saveList.com1
                                 ' A failure here or in OpenSerial leaves the sub early. That skips
                                 ' the channel enable/disable step at the end, so the channel
                                 ' groups keep their previous state.
-                                If Not LoadComportName(0) Then Exit Sub
-                                For t As Integer = 0 To chSerialCbb(0).Items.Count - 1
+                                If Not LoadComportName(serialList.serial1) Then Exit Sub
+                                For t As Integer = 0 To chSerialCbb(serialList.serial1).Items.Count - 1
                                     ' The saved port is opened only if that name is among the
                                     ' ports present now. Otherwise the box stays unselected and
                                     ' the port stays closed.
-                                    If dataText = chSerialCbb(0).Items(t) Then
-                                        chSerialCbb(0).SelectedIndex = t
-                                        If OpenSerial(0) = False Then
+                                    If dataText = chSerialCbb(serialList.serial1).Items(t) Then
+                                        chSerialCbb(serialList.serial1).SelectedIndex = t
+                                        If OpenSerial(serialList.serial1) = False Then
                                             Exit Sub
                                         End If
                                         Exit For
                                     End If
                                 Next
-                            Case 4
-                                If Not LoadComportName(1) Then Exit Sub
-                                For t As Integer = 0 To chSerialCbb(1).Items.Count - 1
-                                    If dataText = chSerialCbb(1).Items(t) Then
-                                        chSerialCbb(1).SelectedIndex = t
-                                        If OpenSerial(1) = False Then
+                            Case saveList.com2
+                                If Not LoadComportName(serialList.serial2) Then Exit Sub
+                                For t As Integer = 0 To chSerialCbb(serialList.serial2).Items.Count - 1
+                                    If dataText = chSerialCbb(serialList.serial2).Items(t) Then
+                                        chSerialCbb(serialList.serial2).SelectedIndex = t
+                                        If OpenSerial(serialList.serial2) = False Then
                                             Exit Sub
                                         End If
                                         Exit For
@@ -560,7 +560,7 @@ err:
         ' Channels are enabled, and the time view selected, only when every port in use is open.
         ' Otherwise the port view is shown so the operator can reconnect.
         If chSerial.Length = 1 Then
-            If chSerial(0).IsOpen Then
+            If chSerial(serialList.serial1).IsOpen Then
                 systemOnOff(True)
                 rdbTime.Checked = True
                 rdbPort.Checked = False
@@ -570,7 +570,7 @@ err:
                 rdbPort.Checked = True
             End If
         Else
-            If chSerial(0).IsOpen And chSerial(1).IsOpen Then
+            If chSerial(serialList.serial1).IsOpen And chSerial(serialList.serial2).IsOpen Then
                 systemOnOff(True)
                 rdbTime.Checked = True
                 rdbPort.Checked = False
@@ -673,17 +673,17 @@ err:
     ''' mode, where chSerial has one element.
     ''' </summary>
     Private Sub exitProcess()
-        If chSerial(0).IsOpen Then
+        If chSerial(serialList.serial1).IsOpen Then
             If runCH1_Thread.IsAlive Then
                 runCH1_Thread.Abort()
             End If
-            chSerial(0).Close()
+            chSerial(serialList.serial1).Close()
         End If
-        If chSerial.Length > 1 AndAlso chSerial(1).IsOpen Then
+        If chSerial.Length > 1 AndAlso chSerial(serialList.serial2).IsOpen Then
             If runCH2_Thread.IsAlive Then
                 runCH2_Thread.Abort()
             End If
-            chSerial(1).Close()
+            chSerial(serialList.serial2).Close()
         End If
     End Sub
 

@@ -50,8 +50,8 @@ Partial Public Class Main_Form
         ' serialChange reads chSerial, so it must be filled before anything that can toggle the
         ' port-mode radio buttons.
         ReDim chSerial(1)
-        chSerial(0) = Serial_1Port
-        chSerial(1) = Serial_2Port
+        chSerial(serialList.serial1) = Serial_1Port
+        chSerial(serialList.serial2) = Serial_2Port
 
         loadConfig()
         formLoad()
@@ -104,17 +104,17 @@ Partial Public Class Main_Form
     End Sub
 
     ''' <summary>
-    ''' Runs for the life of the process. The thread name selects the port: "TH1" is chSerial(0),
-    ''' any other name is chSerial(1).
+    ''' Runs for the life of the process. The thread name selects the port: "TH1" is
+    ''' chSerial(serial1), any other name is chSerial(serial2).
     ''' </summary>
     Private Sub threadFunc(name As String)
 
         Do While True
             Dim selectNum As Short
             If name = "TH1" Then
-                selectNum = 0
+                selectNum = serialList.serial1
             Else
-                selectNum = 1
+                selectNum = serialList.serial2
             End If
 
             ' 기본적으로 Delegate 함수를 정의했을 때 
@@ -195,7 +195,7 @@ Partial Public Class Main_Form
 
                         Select Case cmdString
 
-                            Case commandSelect(0)
+                            Case commandSelect(commandList.nowState)
                                 txbState.BackColor = Color.Green
 
                             ' carVal(0) is a channel bit mask. A channel whose start is still
@@ -203,7 +203,7 @@ Partial Public Class Main_Form
                             ' channels are marked endStop when their countdown is at zero and
                             ' middleStop otherwise. The actual stop happens on the next playTimer
                             ' tick through btnRunning.
-                            Case commandSelect(1)
+                            Case commandSelect(commandList.upState)
                                 If CDbl(carVal(0)) > 0 Then
                                     Dim tmpBinary() As Short = chRunParsing(CShort(carVal(0)))
                                     If tmpBinary(0) = -1 Then
@@ -233,7 +233,7 @@ Partial Public Class Main_Form
                                 End If
                             ' A remote start only moves idle channels to start. playTimer then
                             ' calls btnRunning, which sends the command and starts the countdown.
-                            Case commandSelect(2)
+                            Case commandSelect(commandList.downState)
                                 If CDbl(carVal(0)) > 0 Then
 
                                     Dim tmpBinary() As Short = chRunParsing(CShort(carVal(0)))
@@ -256,7 +256,7 @@ Partial Public Class Main_Form
                             ' Marks the busy channels among the ten of this port as stopped early;
                             ' idle ones stay idle and a start still waiting for playTimer is
                             ' dropped, as with the all-stop button.
-                            Case commandSelect(3)
+                            Case commandSelect(commandList.emoState)
                                 For chIndex As Integer = 1 To 10
 
                                     Dim chNum As Short
@@ -398,8 +398,8 @@ Partial Public Class Main_Form
             serialChange()
 
             ReDim chSerial(1)
-            chSerial(0) = Serial_1Port
-            chSerial(1) = Serial_2Port
+            chSerial(serialList.serial1) = Serial_1Port
+            chSerial(serialList.serial2) = Serial_2Port
 
             pn10Port.Visible = False
             pn10Port.Enabled = False
@@ -445,7 +445,7 @@ Partial Public Class Main_Form
 
             ' In 10-port mode chSerial has one element, so only channels 1..10 have a port.
             ReDim chSerial(0)
-            chSerial(0) = Serial_1Port
+            chSerial(serialList.serial1) = Serial_1Port
 
             pn20Port.Visible = False
             pn20Port.Enabled = False
@@ -486,7 +486,7 @@ Partial Public Class Main_Form
     Private Sub serialChange()
         For i As Integer = 0 To chSerial.Length - 1
             If chSerial(i).IsOpen Then
-                If i = 0 Then
+                If i = serialList.serial1 Then
                     If runCH1_Thread.IsAlive = True Then
                         runCH1_Thread.Abort()
                     End If
@@ -578,10 +578,10 @@ Partial Public Class Main_Form
         Dim chNumPort As Short
         If chNum > 10 Then
             chNumPort = chNum - 10
-            usePort = chSerial(1)
+            usePort = chSerial(serialList.serial2)
         Else
             chNumPort = chNum
-            usePort = chSerial(0)
+            usePort = chSerial(serialList.serial1)
         End If
         ' wait and start send state 0 and start the run. play, middleStop and endStop send state 1
         ' and finish it.
