@@ -105,7 +105,7 @@ Partial Public Class Main_Form
         If rdbport10.Checked = True Then
 
             'CASE 문 변수화
-            portCount = 10
+            portCount = ch10FullCount
             '지정된 변수 설정
             componentSetting(portCount)
 
@@ -202,7 +202,7 @@ Partial Public Class Main_Form
         Else
 
             'CASE 문 변수화
-            portCount = 20
+            portCount = ch20FullCount
             '지정된 변수 설정
             componentSetting(portCount)
 

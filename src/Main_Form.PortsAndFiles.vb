@@ -746,7 +746,7 @@ err:
                 ' An empty file, or one holding only a line break, is rewritten with the header
                 ' first.
                 If writeText = "" Or writeText = vbCrLf Or writeText = Nothing Then
-                    writeText = "TestDate,RunCount" & vbCrLf & file_data & vbCrLf
+                    writeText = csvSaveForm & vbCrLf & file_data & vbCrLf
                 Else
                     ' Rows are keyed by the date text. If the date is present, everything from its
                     ' first occurrence onward is cut and the new row is appended. The day's count
@@ -760,7 +760,7 @@ err:
                     End If
                 End If
             Else
-                writeText = "TestDate,RunCount" & vbCrLf & file_data & vbCrLf
+                writeText = csvSaveForm & vbCrLf & file_data & vbCrLf
             End If
 
             System.IO.File.WriteAllText(file_date, writeText, System.Text.Encoding.UTF8)

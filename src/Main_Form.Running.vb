@@ -44,7 +44,7 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub Main_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Text = "WELNODEX Cartridge Film Pressing JIG Program_Ver 1.1.0"
+        Me.Text = programName & programVer
         formSetting()
 
         ' serialChange reads chSerial, so it must be filled before anything that can toggle the

@@ -1,6 +1,6 @@
 Public Class ManagerForm
     Private Sub ManagerForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Text = "WELNODEX Cartridge Film Pressing JIG Program_Ver 1.1.0-ManagerForm"
+        Me.Text = Main_Form.programName & Main_Form.programVer & "-ManagerForm"
 
         ' Every branch below replaces yellow, so it never remains after load.
         pnOnoff.BackColor = Color.Yellow

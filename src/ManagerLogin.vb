@@ -3,7 +3,7 @@ Public Class ManagerLogin
     Dim managerPW As String = My.Settings.ManagerPW
 
     Private Sub ManagerLogin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Text = "WELNODEX Cartridge Film Pressing JIG Program_Ver 1.1.0-ManagerLogin"
+        Me.Text = Main_Form.programName & Main_Form.programVer & "-ManagerLogin"
         txbManagerID.Text = String.Empty
         txbManagerPW.Text = String.Empty
     End Sub
