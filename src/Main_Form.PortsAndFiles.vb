@@ -102,12 +102,10 @@ Partial Public Class Main_Form
                 Exit Sub
             End If
 
+            startTime(chNum) = sec
             ' Example: 905 s gives "15:05". The format has no hours field, so 3725 s shows as
             ' "02:05".
-            Dim playTime As String = TimeSpan.FromSeconds(sec).ToString("mm\:ss")
-
-            startTime(chNum) = sec
-            chTimeText(chNum).Text = playTime
+            chTimeText(chNum).Text = TimeSpan.FromSeconds(sec).ToString("mm\:ss")
             chTimeText(chNum).BackColor = Color.FromArgb(255, 192, 128)
             chTimeText(chNum).Visible = True
             chTimeText(chNum).Enabled = True
@@ -266,21 +264,17 @@ Partial Public Class Main_Form
 
 #Region "관리자 버튼"
     Private Sub btnManager_Click(sender As Object, e As EventArgs) Handles btnManager.Click
-        Dim pwCheck As DialogResult
         ' The manager form opens only after the login dialog returns OK.
-        pwCheck = ManagerLogin.ShowDialog()
-        If pwCheck = DialogResult.OK Then
+        If ManagerLogin.ShowDialog() = DialogResult.OK Then
             ManagerForm.Show()
         End If
-        Exit Sub
     End Sub
 #End Region
 
 #Region "전체 리셋 버튼"
     Private Sub btnAllReset_Click(sender As Object, e As EventArgs) Handles btnAllReset.Click
-        Dim count As Integer = portCount
         ' Channel arrays are used from index 1 to portCount; these loops never touch index 0.
-        For i As Integer = 1 To count
+        For i As Integer = 1 To portCount
             chTimeText(i).Text = TimeSpan.FromSeconds(startTime(i)).ToString("mm\:ss")
             chTimeText(i).BackColor = Color.FromArgb(255, 192, 128)
         Next
@@ -628,7 +622,7 @@ err:
         Try
             ' If mqttConnect has not yet created the client, this throws and the function returns
             ' False.
-            Return CBool(MQTClient.IsConnected.ToString())
+            Return MQTClient.IsConnected
         Catch ex As System.NullReferenceException
             Return False
         Catch ex As Exception
@@ -644,13 +638,11 @@ err:
     ''' </summary>
     Private Sub systemOnOff(onoff As Boolean)
         If onoff Then
-            Dim count As Integer = portCount
-            For i As Integer = 1 To count
+            For i As Integer = 1 To portCount
                 chGroup(i).Enabled = True
             Next
         Else
-            Dim count As Integer = portCount
-            For i As Integer = 1 To count
+            For i As Integer = 1 To portCount
                 chGroup(i).Enabled = False
             Next
         End If
@@ -702,8 +694,7 @@ err:
         If btnAllRun.Text = "전체" & vbCrLf & "내리기" Then  '전부 내려가기
             ' playTimer is started here, and the other branch leaves it running.
             If Not playTimer.Enabled Then playTimer.Enabled = True
-            Dim count As Integer = portCount
-            For i As Integer = 1 To count
+            For i As Integer = 1 To portCount
                 ' Only idle channels (wait) are started. On the other branch, a start still
                 ' waiting for playTimer (start) is dropped, every other non-idle channel is set to
                 ' middleStop and idle ones are left alone.
@@ -713,8 +704,7 @@ err:
             Next
             btnAllRun.Text = "전체" & vbCrLf & "올리기"
         Else
-            Dim count As Integer = portCount
-            For i As Integer = 1 To count
+            For i As Integer = 1 To portCount
                 If runState(i) = chState.start Then runState(i) = chState.wait
                 If runState(i) <> chState.wait Then
                     runState(i) = chState.middleStop
@@ -732,7 +722,6 @@ err:
             Dim writeText As String = String.Empty
             Dim playYear As String = Format(CDate(playDate(chNum)), "yyyy")
             Dim playMonth As String = Format(CDate(playDate(chNum)), "MM")
-            Dim playDatestr As String = Format(CDate(playDate(chNum)), "dd")
 
             If Dir(filePath, FileAttribute.Directory) = "" Then
                 MkDir(filePath)
@@ -774,7 +763,6 @@ err:
     Private Function loadLocalFile() As Boolean
         Try
             Dim writeText As String = String.Empty
-            Dim saveFolder As String = filePath
             Dim playYear As String = Format(Now, "yyyy")
             Dim playMonth As String = Format(Now, "MM")
             Dim playDatestr As String = Format(Now, "dd")
@@ -782,8 +770,8 @@ err:
             ' playDate was written in the same form.
             Dim todayDate As String = playYear & "-" & playMonth & "-" & playDatestr
 
-            If Dir(saveFolder, FileAttribute.Directory) = "" Then
-                MkDir(saveFolder)
+            If Dir(filePath, FileAttribute.Directory) = "" Then
+                MkDir(filePath)
             End If
 
             Dim file_path As String = (filePath & "\" & playYear & "_" & playMonth & ".csv")

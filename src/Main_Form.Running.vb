@@ -838,9 +838,7 @@ Partial Public Class Main_Form
     ''' 3,0]" &amp; vbCrLf, and WriteLine then adds the port's NewLine.
     ''' </summary>
     Private Function state_updown(ch_num As Short, state_num As Short, srlPort As SerialPort) As Boolean
-        tmpCmdMessage = "setsolch"
-
-        cmdMessage = "[" & tmpCmdMessage & " " & ch_num & "," & state_num & "]" & vbCrLf
+        cmdMessage = "[setsolch " & ch_num & "," & state_num & "]" & vbCrLf
         If SendData(cmdMessage, srlPort) = True Then
             Return False
         Else

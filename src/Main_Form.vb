@@ -45,7 +45,6 @@ Partial Public Class Main_Form
     Dim uploadDelegateFunc As uploadDelegate
     Dim rxMessage As String
     Dim cmdMessage As String
-    Dim tmpCmdMessage As String
     '--일반화 파트--
     Private MQTClient As MqttClient
     ''' <summary>

@@ -132,9 +132,7 @@ emptyFalse:
     ''' 없으면 생성한다
     ''' </summary>
     Private Sub dirUse(ByVal filePath As String)
-        Dim notExistDir As String = Dir(filePath, FileAttribute.Directory)
-
-        If notExistDir = "" Then
+        If Dir(filePath, FileAttribute.Directory) = "" Then
             MkDir(filePath)
         End If
     End Sub
