@@ -420,7 +420,7 @@ Partial Public Class Main_Form
 #Region "CSV 설정파일 불러오고 만드는 함수"
     Private Sub saveConfig()
         On Error GoTo err
-        Dim runBtn As Boolean = False
+        Dim twoPort As Boolean = False
         Dim configFolder As String = AppDomain.CurrentDomain.BaseDirectory & "\Config"
 
         ' Dir returns an empty string when the folder is missing, and only then is it created.
@@ -429,14 +429,14 @@ Partial Public Class Main_Form
         End If
         Dim file_path As String = (configFolder & "\Config.ini")
         If rdbport10.Checked Then
-            runBtn = False
+            twoPort = False
         Else
-            runBtn = True
+            twoPort = True
         End If
         ' loadConfig reads this layout back: minute^second^two-port flag^port 1^port 2, e.g.
         ' "15^0^True^COM3^COM4". The flag is written as True or False text, and it is True when
         ' rdbport10 is unchecked.
-        Dim configText As String = nudMinute.Value & "^" & nudSecond.Value & "^" & runBtn & "^" & cbbPort1.SelectedItem & "^" & cbbPort2.SelectedItem
+        Dim configText As String = nudMinute.Value & "^" & nudSecond.Value & "^" & twoPort & "^" & cbbPort1.SelectedItem & "^" & cbbPort2.SelectedItem
 
         If System.IO.File.Exists(file_path) Then
             System.IO.File.Delete(file_path)
@@ -728,10 +728,10 @@ err:
             End If
 
             ' There is one file per month, named yyyy_MM.csv, headed TestDate,RunCount.
-            Dim file_date As String = filePath & "\" & playYear & "_" & playMonth & ".csv"
+            Dim file_path As String = filePath & "\" & playYear & "_" & playMonth & ".csv"
             Dim file_data As String = playDate(chNum) & "," & playNumber(chNum)
-            If System.IO.File.Exists(file_date) Then
-                writeText = System.IO.File.ReadAllText(file_date, System.Text.Encoding.UTF8)
+            If System.IO.File.Exists(file_path) Then
+                writeText = System.IO.File.ReadAllText(file_path, System.Text.Encoding.UTF8)
                 ' An empty file, or one holding only a line break, is rewritten with the header
                 ' first.
                 If writeText = "" Or writeText = vbCrLf Or writeText = Nothing Then
@@ -752,7 +752,7 @@ err:
                 writeText = csvSaveForm & vbCrLf & file_data & vbCrLf
             End If
 
-            System.IO.File.WriteAllText(file_date, writeText, System.Text.Encoding.UTF8)
+            System.IO.File.WriteAllText(file_path, writeText, System.Text.Encoding.UTF8)
 
 
         Catch ex As Exception

@@ -551,13 +551,13 @@ Partial Public Class Main_Form
         Return TimeSpan.FromSeconds(defSecond).ToString("mm\:ss")
     End Function
 
-    Private Function secondFunc(hour As Short, second As Short) As Short
+    Private Function secondFunc(minute As Short, second As Short) As Short
         Dim functionTime As Short
 
         Try
             ' Short arithmetic: a result above 32767 throws OverflowException, for example 547
             ' minutes giving 32820. That returns -1.
-            functionTime = (hour * 60) + second
+            functionTime = (minute * 60) + second
         Catch ex As Exception
             MsgBox("시간 변환 오류 :: " + ex.Message, vbCritical)
             functionTime = -1
@@ -850,24 +850,24 @@ Partial Public Class Main_Form
     ''' <summary>
     ''' Returns True on failure: port closed, write timeout or any exception.
     ''' </summary>
-    Private Function SendData(SendMessage As String, srl_name As SerialPort) As Boolean
+    Private Function SendData(SendMessage As String, srlPort As SerialPort) As Boolean
 
         Try
-            If srl_name.IsOpen Then
+            If srlPort.IsOpen Then
                 ' Clearing the input here also drops replies not yet read by the polling thread.
                 ' Earlier commands still going out are let out first, not discarded.
-                srl_name.DiscardInBuffer()
-                srl_name.BaseStream.Flush()
+                srlPort.DiscardInBuffer()
+                srlPort.BaseStream.Flush()
 
-                If (srl_name.BytesToRead <> 0) Then
-                    srl_name.DiscardInBuffer()
+                If (srlPort.BytesToRead <> 0) Then
+                    srlPort.DiscardInBuffer()
                 End If
 
                 ' A write not finished within 10 ms throws TimeoutException, which is reported as
                 ' failure.
-                srl_name.WriteTimeout = 10
+                srlPort.WriteTimeout = 10
 
-                srl_name.WriteLine(SendMessage)
+                srlPort.WriteLine(SendMessage)
 
                 Return False
 
