@@ -402,13 +402,10 @@ Partial Public Class Main_Form
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
-            ' Owned components are released only on an explicit dispose, not from the finalizer
-            ' path.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
-            ' Runs in Finally so the base form is still disposed if releasing components throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub

@@ -371,7 +371,6 @@ Partial Public Class Main_Form
                         .Parity = IO.Ports.Parity.None
                         .StopBits = IO.Ports.StopBits.One
                         .Handshake = IO.Ports.Handshake.None
-                        ' Both timeouts are in milliseconds.
                         .ReadTimeout = 50
                         .WriteTimeout = 1
                     End With

@@ -825,7 +825,6 @@ Partial Public Class Main_Form
             Mqtt_DataSend(mqttSendData)
             finishRefresh(chNum)
 
-            ' VB converts the text to a number before adding 1.
             txbToday.Text += 1
             runState(chNum) = chState.wait
 

@@ -4,10 +4,6 @@ Imports uPLibrary.Networking.M2Mqtt
 Partial Public Class Main_Form
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Enum members are numbered from zero in declaration order, so reordering or inserting one
-    ''' shifts every later value.
-    ''' </summary>
     Private Enum chState
         wait    'PLC to Cartridge Film Pressing JIG
         start   'Cartridge Film Pressing JIG to PLC
@@ -21,9 +17,6 @@ Partial Public Class Main_Form
         serial2
     End Enum
 
-    ''' <summary>
-    ''' Members run 0 to 4 here; a new member belongs at the end to keep earlier numbers unchanged.
-    ''' </summary>
     Private Enum saveList
         min
         sec

@@ -15,10 +15,6 @@ Imports Task = System.Threading.Tasks.Task
 Partial Public Class Main_Form
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' A Public Const value is copied into each referencing assembly at compile time. Any such
-    ''' assembly must be rebuilt after the name or version here changes.
-    ''' </summary>
     Public Const programName As String = "WELNODEX Cartridge Film Pressing JIG Program_"
     Public Const programVer As String = "Ver 1.1.0"
     ' ch20 = FULL 생산
@@ -36,10 +32,6 @@ Partial Public Class Main_Form
 
     '--GUI시에 사용--
     Dim runCH1_Thread As Thread
-    ''' <summary>
-    ''' Threads held here do not own the form's controls, so reading or writing a control from them
-    ''' must be marshalled with Invoke. Dim at class level makes these fields Private.
-    ''' </summary>
     Dim runCH2_Thread As Thread
 
     Dim uploadDelegateFunc As uploadDelegate
@@ -58,11 +50,6 @@ Partial Public Class Main_Form
 
     Friend WithEvents pn20Port As Panel
     Friend WithEvents btnManager As Button
-    ''' <summary>
-    ''' This is a Windows Forms timer, so Tick is raised on the UI thread through the message loop.
-    ''' Its handler may touch controls directly, but a long handler or a blocked UI thread delays
-    ''' every later tick.
-    ''' </summary>
     Friend WithEvents playTimer As System.Windows.Forms.Timer
     Friend WithEvents txbState As TextBox
 

@@ -5,8 +5,6 @@ Public Class ManagerForm
         ' Every branch below replaces yellow, so it never remains after load.
         pnOnoff.BackColor = Color.Yellow
 
-        ' In VB a Nothing string equals String.Empty, so unset values also count as missing and
-        ' show red.
         If Main_Form.mqttBroker = String.Empty Or Main_Form.mqttTopic = String.Empty Then
             pnOnoff.BackColor = Color.Red
         Else

@@ -9,7 +9,7 @@ Public Class ManagerLogin
     End Sub
 
     Private Sub OK_Click(sender As Object, e As EventArgs) Handles OK.Click
-        ' Blank input is checked first so it gets its own message; Or evaluates both sides.
+        ' Blank input is checked first so it gets its own message.
         If txbManagerID.Text = String.Empty Or txbManagerPW.Text = String.Empty Then
             MsgBox("아이디 혹은 비밀번호를 입력하지 않았습니다.", MsgBoxStyle.Exclamation)
         Else
@@ -18,7 +18,6 @@ Public Class ManagerLogin
             If txbManagerID.Text <> managerID Or txbManagerPW.Text <> managerPW Then
                 MsgBox("아이디 혹은 비밀번호가 옳지 않습니다.", MsgBoxStyle.Exclamation)
             Else
-                ' Setting DialogResult closes the modal dialog and returns OK to ShowDialog.
                 Me.DialogResult = DialogResult.OK
             End If
         End If

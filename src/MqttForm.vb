@@ -88,8 +88,7 @@ emptyFalse:
 
                 Dim rContent As String = File.ReadAllText(resultFilePath, Encoding.UTF8)
 
-                ' An empty file returns False; comparing a string with Nothing treats Nothing as
-                ' an empty string.
+                ' An empty file returns False.
                 If rContent <> Nothing Or rContent <> "" Then
 
                     Dim arrContent As String() = Split(rContent, "^")
@@ -98,8 +97,6 @@ emptyFalse:
                     ' while none returns False without a message.
                     If UBound(arrContent) = 1 Then
 
-                        ' Mid and InStr are 1-based: for "abc^de" InStr gives 4, so the address is
-                        ' characters 1 to 3, "abc", and the topic starts at 5, "de".
                         txbMqttAd.Text = Mid(rContent, 1, InStr(rContent, "^") - 1)
                         txbMqttTp.Text = Mid(rContent, InStr(rContent, "^") + 1, rContent.Length)
 
