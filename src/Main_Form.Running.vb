@@ -137,7 +137,6 @@ Partial Public Class Main_Form
             If chSerial(serialNum).IsOpen Then
 
                 rxMessage = String.Empty
-                cmdMessage = String.Empty
 
                 rxMessage = chSerial(serialNum).ReadExisting()
 
@@ -159,8 +158,6 @@ Partial Public Class Main_Form
                         If Not (i = FStxIndex) Then
                             rxMessage = Mid(rxMessage, InStr(rxMessage, vbCr) + 1, rxMessage.Length)
                         End If
-
-                        cmdMessage = Mid(rxMessage, 1, InStr(rxMessage, vbCr) + 1)
 
                         ' Cutting at "[" also skips the LF left at the front of a frame by a CRLF
                         ' terminator.
@@ -279,7 +276,6 @@ Partial Public Class Main_Form
                     chSerial(serialNum).BaseStream.Flush()
 
                     rxMessage = String.Empty
-                    cmdMessage = String.Empty
 
                 Else
                     ' A poll that reads nothing turns the indicator red, so it stays green only
@@ -837,8 +833,7 @@ Partial Public Class Main_Form
     ''' 3,0]" &amp; vbCrLf, and WriteLine then adds the port's NewLine.
     ''' </summary>
     Private Function state_updown(ch_num As Short, state_num As Short, srlPort As SerialPort) As Boolean
-        cmdMessage = "[setsolch " & ch_num & "," & state_num & "]" & vbCrLf
-        If SendData(cmdMessage, srlPort) = True Then
+        If SendData("[setsolch " & ch_num & "," & state_num & "]" & vbCrLf, srlPort) = True Then
             Return False
         Else
             Return True

@@ -36,7 +36,6 @@ Partial Public Class Main_Form
 
     Dim uploadDelegateFunc As uploadDelegate
     Dim rxMessage As String
-    Dim cmdMessage As String
     '--일반화 파트--
     Private MQTClient As MqttClient
     ''' <summary>
